@@ -1,0 +1,23 @@
+Namespace My
+    <Global.System.Runtime.CompilerServices.CompilerGeneratedAttribute()>  _
+    Partial Friend NotInheritable Class MySettings
+        Inherits Global.System.Configuration.ApplicationSettingsBase
+
+        Private Shared defaultInstance As MySettings = CType(Global.System.Configuration.ApplicationSettingsBase.Synchronized(New MySettings()), MySettings)
+
+        Public Shared ReadOnly Property [Default]() As MySettings
+            Get
+                Return defaultInstance
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.WebServiceUrl),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://localhost:8090/ExigoApi.asmx")>  _
+        Public ReadOnly Property ImportCommissionAdjustments_com_exigo_api_ExigoApi() As String
+            Get
+                Return CType(Me("ImportCommissionAdjustments_com_exigo_api_ExigoApi"), String)
+            End Get
+        End Property
+    End Class
+End Namespace
