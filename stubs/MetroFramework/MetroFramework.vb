@@ -37,5 +37,17 @@ Namespace Controls
         Public Property UseSelectable As Boolean
         Public Property WaterMarkColor As System.Drawing.Color
         Public Property WaterMarkFont As System.Drawing.Font
+
+        Private reportedText As String = ""
+
+        ''' <summary>
+        ''' Reports only a real change of the text. Mono's TextBox also reports one when the designer
+        ''' sets Lines or SelectedText to nothing, and a Metro text box does not.
+        ''' </summary>
+        Protected Overrides Sub OnTextChanged(e As EventArgs)
+            If Text = reportedText Then Return
+            reportedText = Text
+            MyBase.OnTextChanged(e)
+        End Sub
     End Class
 End Namespace
