@@ -33,8 +33,8 @@ Module Program
             Dim context = listener.GetContext()
             Dim answer As String
             Try
-                answer = "<SetQualificationOverrideResult xmlns=""" & ApiNamespace & """><Result /></SetQualificationOverrideResult>"
                 Store(Read(context.Request))
+                answer = "<SetQualificationOverrideResult xmlns=""" & ApiNamespace & """><Result /></SetQualificationOverrideResult>"
             Catch ex As Exception
                 Console.Error.WriteLine("Refused: " & ex.Message)
                 context.Response.StatusCode = 500
