@@ -32,32 +32,41 @@ Public Class Form1
         Dim sberr As New Text.StringBuilder
         'Open Excel Spreadsheet
         Dim ExcelObj As New Excel.Application
-        ' This stays Nothing until a file is picked with the DataSheet button.
-        excelFile = datasheet
+        Dim lastRow As Integer = 1
+        Try
+            ' This stays Nothing until a file is picked with the DataSheet button.
+            excelFile = datasheet
 
-        ExcelObj.Visible = True
-        Dim ExcelWb As Excel.Workbook = ExcelObj.Workbooks.Open(excelFile)
+            ExcelObj.Visible = True
+            Dim ExcelWb As Excel.Workbook = ExcelObj.Workbooks.Open(excelFile)
 
-        'Select the appropriate worksheet tab
-        Dim ws As Excel.Worksheet = ExcelWb.Sheets(1)
-        Dim rg As Excel.Range = ws.Columns(1)
-        ' The last row is where column A first runs into a blank cell, so rows below a gap in
-        ' column A are never read.
-        Dim lastRow As Integer = rg.End(Excel.XlDirection.xlDown).Row
-        Dim custid As String
-        Dim amt As String
+            'Select the appropriate worksheet tab
+            Dim ws As Excel.Worksheet = ExcelWb.Sheets(1)
+            Dim rg As Excel.Range = ws.Columns(1)
+            ' The last row is where column A first runs into a blank cell, so rows below a gap in
+            ' column A are never read.
+            Do While rg.Cells(lastRow + 1, 1).Value IsNot Nothing
+                lastRow += 1
+            Loop
+            Dim custid As String
+            Dim amt As String
 
-        ' Row 1 is a header; data starts at row 2.
-        For i = 2 To lastRow
-            custid = ws.Cells(i, "A").value
-            amt = ws.Cells(i, "B").value
-            Dim response As String = apicall(custid, amt)
-            If response.Contains("Error") Then
-                sberr.Append("For: " & custid & " " & response & vbNewLine)
-            End If
-        Next
+            ' Row 1 is a header; data starts at row 2.
+            For i = 2 To lastRow
+                custid = ws.Cells(i, "A").value
+                amt = ws.Cells(i, "B").value
+                Dim response As String = apicall(custid, amt)
+                If response.Contains("Error") Then
+                    sberr.Append("For: " & custid & " " & response & vbNewLine)
+                End If
+            Next
 
-        ExcelObj.Quit()
+        Catch ex As Exception
+            MsgBox("Could not read the workbook: " & ex.Message)
+            Return
+        Finally
+            ExcelObj.Quit()
+        End Try
         If sberr.Length > 0 Then
             MsgBox("Found The following Errors" & vbNewLine & sberr.ToString)
         Else

@@ -3,10 +3,6 @@
 ' handing on to ExcelDataReader: .xlsx and .xls, and .csv through its CSV reader. A cell's value
 ' comes back as Excel gives it: numbers as Double, text as String, an empty cell as Nothing.
 
-Public Enum XlDirection
-    xlDown
-End Enum
-
 Public Class Application
     Public Property Visible As Boolean
     Public ReadOnly Property Workbooks As New Workbooks
@@ -111,14 +107,10 @@ Public Class Range
         End Get
     End Property
 
-    ''' <summary>
-    ''' Going down: the last cell of the filled run that starts at this range's top cell.
-    ''' </summary>
-    Public Function [End](direction As XlDirection) As Range
-        Dim last = Row
-        Do While sheet.CellValue(last + 1, column) IsNot Nothing
-            last += 1
-        Loop
-        Return New Range(sheet, last, column)
-    End Function
+    ''' <summary>A cell by 1-based row and column, counted from this range's top left cell.</summary>
+    Public ReadOnly Property Cells(row As Integer, column As Integer) As Range
+        Get
+            Return New Range(sheet, Me.Row + row - 1, Me.column + column - 1)
+        End Get
+    End Property
 End Class
