@@ -68,6 +68,24 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
+    Public Sub ProcessOverridesBeforeAFileIsPickedShowsAMessageInsteadOfFailing()
+        Using form = TypedForm(), closer As New System.Windows.Forms.Timer With {.Interval = 200}
+            Dim messageShown = False
+            AddHandler closer.Tick, Sub()
+                                        For Each window In System.Windows.Forms.Application.OpenForms.Cast(Of System.Windows.Forms.Form)().ToArray()
+                                            If window IsNot form Then messageShown = True : window.Close()
+                                        Next
+                                    End Sub
+            form.Show()
+            closer.Start()
+
+            DirectCast(form.Controls("MetroButton1"), System.Windows.Forms.Button).PerformClick()
+
+            Assert.True(messageShown)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ClientDropsDefaultCredentialsForARemoteAddressUnlessTheyWereSetExplicitly()
         ' The configured address is on localhost, which the client treats as local.
         Dim implicit As New ExigoApi
